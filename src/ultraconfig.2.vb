@@ -11,7 +11,7 @@ Partial Public Class ultraconfig
 
 #Region "Init"
 
-    Private Sub ultraconfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ultraconfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Kept False for the whole load, so handlers fired while controls are filled and set do
         ' not save half-loaded values.
@@ -176,7 +176,7 @@ Partial Public Class ultraconfig
 #Region "Main"
 
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ' Make everything invisible
         If TabControl1.TabPages.Item(0).Text = "Config" Then
             Dim ctrl As Control
@@ -242,50 +242,50 @@ Partial Public Class ultraconfig
 
 #Region "PathStuff"
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         FolderBrowserDialog1.Description = "Path to MAME Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         ' Stored with a trailing backslash, as the other folder buttons here also do.
         If dlgresult = vbOK Then TextBox1.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         FolderBrowserDialog1.Description = "Path to Marquees Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox3.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         FolderBrowserDialog1.Description = "Path to Snapshots Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox9.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         FolderBrowserDialog1.Description = "Path to Titles Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox16.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         FolderBrowserDialog1.Description = "Path to Flyers Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox17.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         FolderBrowserDialog1.Description = "Path to Cabinets Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox18.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         FolderBrowserDialog1.Description = "Path to CPanel Folder"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox19.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub TextBox21_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox21_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox21.GotFocus
         StatusBar1.Text = "It's OK to leave this blank. For cocktail mode, use -ROL or -ROR."
     End Sub
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
@@ -319,22 +319,22 @@ Partial Public Class ultraconfig
             TextBox14.Text = src
         End If
     End Sub
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         FolderBrowserDialog1.Description = "Path to Attract Videos"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox25.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub TextBox25_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox25_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox25.GotFocus
         StatusBar1.Text = "Leave this box blank if you have no attract videos"
     End Sub
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         FolderBrowserDialog1.Description = "Path to MP3 Directory"
         Dim dlgresult As String
         dlgresult = FolderBrowserDialog1.ShowDialog
         If dlgresult = vbOK Then TextBox26.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
-    Private Sub TextBox26_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox26_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.GotFocus
         StatusBar1.Text = "Leave this box blank if you do not wish to have background MP3s"
     End Sub
 
@@ -411,7 +411,7 @@ Partial Public Class ultraconfig
 
 #Region "Controller"
 
-    Private Sub ComboBox22_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox22_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox22.SelectedIndexChanged
         Controller = ComboBox22.Text
         ' Preset stays True while the key combos are rewritten and through the save, and is
         ' cleared only at the very end.
@@ -503,16 +503,16 @@ Partial Public Class ultraconfig
         Preset = False
 
     End Sub
-    Private Sub ComboBox2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.GotFocus
         StatusBar1.Text = "Move Wheel Up 1 Marquee"
     End Sub
-    Private Sub ComboBox3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.GotFocus
         StatusBar1.Text = "Move Wheel Down 1 Marquee"
     End Sub
-    Private Sub ComboBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.GotFocus
         StatusBar1.Text = "Move Wheel Forward to Next Letter"
     End Sub
-    Private Sub ComboBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox5.GotFocus
         StatusBar1.Text = "Move Wheel Back to Previous Letter "
     End Sub
     Private Sub ComboBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.GotFocus
@@ -525,19 +525,19 @@ Partial Public Class ultraconfig
     Private Sub ComboBox8_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox8.GotFocus
         StatusBar1.Text = "Adjust Wheel Size"
     End Sub
-    Private Sub ComboBox9_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox9_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox9.GotFocus
         StatusBar1.Text = "Sub-category Listing"
     End Sub
-    Private Sub ComboBox10_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox10_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox10.GotFocus
         StatusBar1.Text = "Play or Sub-category"
     End Sub
-    Private Sub ComboBox11_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox11_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox11.GotFocus
         StatusBar1.Text = "Alternate Artwork"
     End Sub
-    Private Sub ComboBox12_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox12_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox12.GotFocus
         StatusBar1.Text = "Game Over"
     End Sub
-    Private Sub ComboBox20_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox20_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox20.GotFocus
         StatusBar1.Text = "Add a Favorite Game from within ultrastyle"
     End Sub
 
@@ -728,7 +728,7 @@ Partial Public Class ultraconfig
     Private Sub CheckBox15_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox15.GotFocus
         StatusBar1.Text = "Check this box to run ultrastyle at startup, uncheck to remove from startup"
     End Sub
-    Private Sub TextBox22_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox22_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox22.GotFocus
         StatusBar1.Text = "Event Sounds all share this volume level, valid range is 0-100"
     End Sub
     Private Sub TextBox23_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox23.GotFocus

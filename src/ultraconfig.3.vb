@@ -66,7 +66,7 @@ Partial Public Class ultraconfig
     Dim Preset As Boolean
 
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
 
         OpenFileDialog1.Filter = "Configuration Settings (*.ini)|*.ini"
 
@@ -444,7 +444,7 @@ Partial Public Class ultraconfig
     ''' set during loading; the label is refreshed either way. Each root needs at least two
     ''' children.
     ''' </summary>
-    Private Sub TreeView2_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView2_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView2.AfterCheck
         If LoadFinish = True Then
             If TreeView2.SelectedNode.Parent Is Nothing Then
                 If TreeView2.SelectedNode.Checked = False Then
@@ -468,19 +468,19 @@ Partial Public Class ultraconfig
         Label41.Text = CNum.ToString & " categories available in ultrastyle"
     End Sub
 
-    Private Sub TreeView2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TreeView2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView2.MouseDown
         TreeView2.SelectedNode = TreeView2.GetNodeAt(TreeView2.PointToClient(Cursor.Position))
     End Sub
 
-    Private Sub TreeView2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TreeView2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeView2.GotFocus
         StatusBar1.Text = "Double-Click a Category to display how many games you have in it, and how many of those are not clones."
     End Sub
 
-    Private Sub TreeView2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TreeView2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeView2.LostFocus
         StatusBar1.Text = ""
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         If TreeView2.Enabled = True Then
             Dim x As TreeNode
             ' Same rule as Button15_Click, applied to the category list.
@@ -493,7 +493,7 @@ Partial Public Class ultraconfig
         End If
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         If TreeView2.Enabled = True Then
             Dim x As TreeNode
             ' Same rule as Button15_Click, applied to the category list.
@@ -513,15 +513,15 @@ Partial Public Class ultraconfig
 
 #Region "Category Files"
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         TreeView3.ExpandAll()
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         TreeView3.CollapseAll()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim x As TreeNode
         ' Same rule as Button15_Click, applied to the autoplay list.
         For Each x In Me.TreeView3.Nodes
@@ -532,7 +532,7 @@ Partial Public Class ultraconfig
         Next
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim x As TreeNode
         ' Same rule as Button15_Click, applied to the autoplay list.
         For Each x In Me.TreeView3.Nodes
@@ -548,7 +548,7 @@ Partial Public Class ultraconfig
     ''' counts checked roots, and the selection is written through SaveAutoPlay, the same save the
     ''' autoplay text boxes use.
     ''' </summary>
-    Private Sub TreeView3_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView3_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView3.AfterCheck
         If TreeView3.SelectedNode.Parent Is Nothing Then
             If TreeView3.SelectedNode.Checked Then
                 TreeView3.SelectedNode.Text = "*" & TreeView3.SelectedNode.Text
@@ -570,67 +570,67 @@ Partial Public Class ultraconfig
         Label51.Text = Ac.ToString & " games available for AutoPlay"
     End Sub
 
-    Private Sub TreeView3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TreeView3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView3.MouseDown
         TreeView3.SelectedNode = TreeView3.GetNodeAt(TreeView3.PointToClient(Cursor.Position))
     End Sub
 
-    Private Sub TreeView3_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TreeView3_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeView3.GotFocus
         StatusBar1.Text = "Clicking the + next to a rom name will give you 'clone of' information and the roms real name"
     End Sub
 
 #End Region
 
-    Private Sub TextBox28_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox28_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox28.TextChanged
         If LoadFinish = True Then
             SaveOther()
         End If
     End Sub
 
-    Private Sub Label57_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label57_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label57.MouseHover
         StatusBar1.Text = "Line B: This name appears below the screenshot cube and on the marquee if you have no pic for the marquee"
     End Sub
 
-    Private Sub Label58_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label58_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label58.MouseHover
         StatusBar1.Text = "Line C: This is the filename that ultrastyle looks to for a screenshot and marquee file and adds a .jpg to the end"
     End Sub
 
-    Private Sub Label60_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label60_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label60.MouseHover
         StatusBar1.Text = "Line E: The EXE itself plus any command line switches"
     End Sub
 
-    Private Sub Label61_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label61_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label61.MouseHover
         StatusBar1.Text = "Line A: Any text in this line is ignored, it's to help divide the EXEs"
     End Sub
 
-    Private Sub Label39_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label39_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label39.MouseHover
         StatusBar1.Text = "Line D: This is the full path to the EXE your trying to run. Do not include the EXE itself."
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         System.Diagnostics.Process.Start("http://ultrastyle-forum.example")
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         System.Diagnostics.Process.Start("www.ultrastyle-home.example")
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         System.Diagnostics.Process.Start("www.mame.net")
     End Sub
 
-    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         System.Diagnostics.Process.Start("www.classicgaming.com/mame32qa/")
     End Sub
 
-    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         System.Diagnostics.Process.Start("www.mameworld.net/catlist")
     End Sub
 
-    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
         System.Diagnostics.Process.Start("http://nplayers.arcadebelgium.be")
     End Sub
 
-    Private Sub CheckBox21_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox21.Click
         If CheckBox21.Checked = True Then
             MsgBox("The Setup Wizard will appear the next time you run ultraconfig.", MsgBoxStyle.Information, "Setup Wizard")
             ' cfg\sw is only ever created empty or deleted, so its existence alone records that
@@ -657,7 +657,7 @@ Partial Public Class ultraconfig
         System.Diagnostics.Process.Start("https://www.paypal.com/xclick/business=donations%40ultrastyle-home%2eexample&item_name=ultrastyle%20Front%2dend&no_shipping=0&no_note=1&tax=0&currency_code=USD")
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         System.Diagnostics.Process.Start("www.ultrastyle-home.example")
     End Sub
 
@@ -667,7 +667,7 @@ Partial Public Class ultraconfig
     ''' Back reuses this method, so a case can be reached from the step after it as well as the one
     ''' before it. Each case must set the visibility and button text it depends on.
     ''' </summary>
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Select Case NEX
             Case 1
                 ' CheckBox20 is made visible only in step 5, so this runs when leaving the final
@@ -796,7 +796,7 @@ Partial Public Class ultraconfig
     ''' before it and leaves NEX one past that. Example: step 3 is showing, NEX = 4, 4 - 2 = 2, so
     ''' step 2 is shown and NEX becomes 3.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' After step 5, NEX has wrapped to 1, so it is lifted to 6 first: 6 - 2 = 4 shows step 4.
         ' Case 1 hides this button, so Back is never offered from step 1, where NEX = 2 would drop
         ' to 0 and match no case.

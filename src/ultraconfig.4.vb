@@ -59,7 +59,7 @@ Partial Public Class ultraconfig
     Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
 #End Region
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Dim myProcess As New System.Diagnostics.Process()
         Dim myProcess2 As New System.Diagnostics.Process()
         'Launch li.txt creation
@@ -144,7 +144,7 @@ Partial Public Class ultraconfig
         End If
     End Sub
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Dim myProcess As New System.Diagnostics.Process()
         'Launch sets.txt creation
         System.Environment.CurrentDirectory = TextBox1.Text
@@ -209,7 +209,7 @@ Partial Public Class ultraconfig
         End If
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         Dim myProcess As New System.Diagnostics.Process()
         'Launch MyRominfo creation
         System.Environment.CurrentDirectory = Application.StartupPath
@@ -245,7 +245,7 @@ Partial Public Class ultraconfig
         End If
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         Dim myProcess As New System.Diagnostics.Process()
         'Launch category creation
         System.Environment.CurrentDirectory = Application.StartupPath
@@ -267,7 +267,7 @@ Partial Public Class ultraconfig
         Process.Start("http://fe.donkeyfly.com/controls/controls.php")
     End Sub
 
-    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
         Process.Start("www.mameworld.net/catlist")
     End Sub
 
@@ -275,21 +275,21 @@ Partial Public Class ultraconfig
     ''' Label65 serves as the help text area. Hovering over a link replaces its text, and leaving
     ''' the group box restores the step instructions.
     ''' </summary>
-    Private Sub LinkLabel6_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LinkLabel6_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel6.MouseHover
         Me.Label65.Text = "Catlist is a depository of files that is used to categorize your games. If you want to use " & _
         "ultrastyle in filtered mode, you will have to download either catlist.ini or genrev.ini from the catlist website."
     End Sub
 
-    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         Process.Start("http://nplayers.arcadebelgium.be")
     End Sub
 
-    Private Sub LinkLabel7_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LinkLabel7_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel7.MouseHover
         Me.Label65.Text = "NPlayers is a category file that will give you additional player information. Download and place in the NPlayers subdirectory." & _
             " Please only download the MAME version of Nplayers regardless of which version (MAME or MAME32) you have."
     End Sub
 
-    Private Sub GroupBox34_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox34_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox34.MouseLeave
         Me.Label65.Text = "This step is optional. If you want to have filtering enabled, you have to download the catlist.ini or genrev.ini file from the catlist" & _
             " link below. Please make sure to download the catlist or genrev file that is the same as the version of MAME that you are using. Once you " & _
             "have unzipped the file, go to the Filtering options tab, and check the ultrastyle filtering box. Browse for the path to your catlist.ini " & _

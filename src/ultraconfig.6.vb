@@ -27,6 +27,10 @@ Partial Public Class ultraconfig
     Dim MButtons As String
     Dim MBC As String
     Dim DIR As String
+    Dim MamePath, MameExe, MarqueePath, SnapPath, TitlePath, FlyerPath, CabPath, CPanelPath, VidPath, MP3Path As String
+    Dim ChooseFont, Fontsize, FontR, FontG, FontB, MR, MG, MB, CLP, AOT, ShutDown As String
+    Dim CubeSize, SkinFolder, PackFolder, EventVol, MP3Vol, CatPath, Ton, Time, Star, readnum As String
+    Dim tgnum, TCNum, readcnum As Integer
 #Region " Windows Form Designer generated code "
 
     Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
@@ -227,7 +231,7 @@ Partial Public Class ultraconfig
     End Sub
 
 
-    Private Sub TabControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.Click
 
         If LoadFinish = True Then
             'update resources (ram)

@@ -1,0 +1,60 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers: each test starts from the shipped cfg files, writes its own, and starts the form
+''' as the program does. Message boxes and dialogs that a handler opens are closed by a timer.
+''' </summary>
+Module Ui
+    Function Cfg(ByVal name As String) As String
+        Return Path.Combine(Application.StartupPath, "cfg", name)
+    End Function
+
+    Sub ResetCfg()
+        Dim dir As String = Path.Combine(Application.StartupPath, "cfg")
+        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        Directory.CreateDirectory(dir)
+        For Each f As String In Directory.GetFiles(Path.Combine(Application.StartupPath, "shipped"))
+            File.Copy(f, Path.Combine(dir, Path.GetFileName(f)))
+        Next
+    End Sub
+
+    Sub WriteCfg(ByVal name As String, ByVal ParamArray lines() As String)
+        File.WriteAllLines(Cfg(name), lines)
+    End Sub
+
+    ''' <summary>The shipped config.ini with line n (1-based) replaced.</summary>
+    Sub SetConfigLine(ByVal n As Integer, ByVal value As String)
+        Dim lines() As String = File.ReadAllLines(Cfg("config.ini"))
+        lines(n - 1) = value
+        File.WriteAllLines(Cfg("config.ini"), lines)
+    End Sub
+
+    Function ConfigLine(ByVal n As Integer) As String
+        Return File.ReadAllLines(Cfg("config.ini"))(n - 1)
+    End Function
+
+    Function StartForm() As ultraconfig
+        Dim f As New ultraconfig
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Runs act and closes every window it opens besides the forms already open.</summary>
+    Sub ClosingDialogs(ByVal act As Action)
+        Dim t As New Timer With {.Interval = 200}
+        Dim keep As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If Not keep.Contains(frm) Then frm.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+End Module
