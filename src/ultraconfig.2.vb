@@ -62,11 +62,9 @@ Partial Public Class ultraconfig
         MP3Path = sr.ReadLine
         ChooseFont = sr.ReadLine
         Fontsize = sr.ReadLine
-        ' The font colour is stored as red, blue, green in that order, unlike the red, green, blue
-        ' order that Color.FromArgb takes.
         FontR = sr.ReadLine
-        FontB = sr.ReadLine
         FontG = sr.ReadLine
+        FontB = sr.ReadLine
         MBC = sr.ReadLine
         MR = sr.ReadLine
         MG = sr.ReadLine

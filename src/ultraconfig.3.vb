@@ -361,6 +361,7 @@ Partial Public Class ultraconfig
     ''' waits for LoadFinish.
     ''' </summary>
     Private Sub TreeView1_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterCheck
+        TreeView1.SelectedNode = e.Node
         If TreeView1.SelectedNode.Parent Is Nothing Then
             If TreeView1.SelectedNode.Checked Then
                 TreeView1.SelectedNode.Text = "*" & TreeView1.SelectedNode.Text
@@ -390,8 +391,7 @@ Partial Public Class ultraconfig
 
     Private Sub TreeView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseDown
         ' Clicking a node's check box does not select the node, so the node under the cursor is
-        ' selected here. AfterCheck reads SelectedNode rather than e.Node, and without this it
-        ' would act on whatever node was selected before.
+        ' selected here. AfterCheck selects e.Node itself, since Mono raises it before MouseDown.
         TreeView1.SelectedNode = TreeView1.GetNodeAt(TreeView1.PointToClient(Cursor.Position))
     End Sub
 
@@ -413,9 +413,8 @@ Partial Public Class ultraconfig
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim x As TreeNode
-        ' SelectedNode is set before each change because AfterCheck works on SelectedNode, not on
-        ' the node passed in the event. Only nodes not yet in the target state are changed, so
-        ' each star and counter step is applied once.
+        ' Only nodes not yet in the target state are changed, so each star and counter step is
+        ' applied once.
         For Each x In Me.TreeView1.Nodes
             TreeView1.SelectedNode = x
             If x.Checked = False Then
@@ -426,7 +425,7 @@ Partial Public Class ultraconfig
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Dim x As TreeNode
-        ' Same rule as Button15_Click: select first, and change only nodes still checked.
+        ' Same rule as Button15_Click: change only nodes still checked.
         For Each x In Me.TreeView1.Nodes
             TreeView1.SelectedNode = x
             If x.Checked = True Then
@@ -445,6 +444,7 @@ Partial Public Class ultraconfig
     ''' children.
     ''' </summary>
     Private Sub TreeView2_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView2.AfterCheck
+        TreeView2.SelectedNode = e.Node
         If LoadFinish = True Then
             If TreeView2.SelectedNode.Parent Is Nothing Then
                 If TreeView2.SelectedNode.Checked = False Then
@@ -549,6 +549,7 @@ Partial Public Class ultraconfig
     ''' autoplay text boxes use.
     ''' </summary>
     Private Sub TreeView3_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView3.AfterCheck
+        TreeView3.SelectedNode = e.Node
         If TreeView3.SelectedNode.Parent Is Nothing Then
             If TreeView3.SelectedNode.Checked Then
                 TreeView3.SelectedNode.Text = "*" & TreeView3.SelectedNode.Text
@@ -746,8 +747,8 @@ Partial Public Class ultraconfig
                     If File.Exists(Application.StartupPath & "\cfg\category.txt") Then
                         File.Delete(Application.StartupPath & "\cfg\category.txt")
                     End If
-                    If File.Exists(Application.StartupPath & "\cfg\LI.txt") Then
-                        File.Delete(Application.StartupPath & "\cfg\LI.txt")
+                    If File.Exists(Application.StartupPath & "\cfg\li.txt") Then
+                        File.Delete(Application.StartupPath & "\cfg\li.txt")
                     End If
                     If File.Exists(Application.StartupPath & "\cfg\mini-LI.txt") Then
                         File.Delete(Application.StartupPath & "\cfg\mini-LI.txt")

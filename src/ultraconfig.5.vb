@@ -396,7 +396,7 @@ Partial Public Class ultraconfig
         'fill the treeview with the games from the rom info list.
         Dim sname1 As String = Application.StartupPath & "\cfg\myrominfo.txt"
         Dim lmyfile1 As New FileInfo(sname1)
-        Fnum = 0
+        If TV Is TreeView1 Then Fnum = 0
         tgnum = 0  'Total number of games
         If lmyfile1.Exists Then
             'go and open "myrominfo.txt" to pick out all of the gamenames

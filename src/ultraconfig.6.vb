@@ -208,7 +208,7 @@ Partial Public Class ultraconfig
         Dim fName As String
         Dim fs As FileStream
         Dim Writer As StreamWriter
-        fName = Application.StartupPath & "\cfg\Other.txt"
+        fName = Application.StartupPath & "\cfg\other.txt"
         fs = New FileStream(fName, FileMode.Create, FileAccess.Write, FileShare.ReadWrite)
         Writer = New StreamWriter(fs)
 
@@ -334,7 +334,7 @@ Partial Public Class ultraconfig
         For Each TN In tvMainList.Nodes
             With tvMainList.Nodes
                 ' Wait is left False here, so each uncheck fires AfterCheck, which recounts and,
-                ' after loading, rewrites MyList.txt.
+                ' after loading, rewrites mylist.txt.
                 If TN.Text.ToUpper Like HL.ToUpper Then
                     TN.Checked = False
                     ' Counts every match, including games that were already unchecked, so the
@@ -358,7 +358,7 @@ Partial Public Class ultraconfig
         Dim TNC As Integer = 0
         Cursor.Current = Cursors.WaitCursor
         ' Wait suppresses the per-node save in Count. Only the final Count call below writes
-        ' MyList.txt.
+        ' mylist.txt.
         Wait = True
         For Each TN In tvMainList.Nodes
             With tvMainList.Nodes
@@ -456,7 +456,7 @@ Partial Public Class ultraconfig
         Dim Writer As StreamWriter
         Dim TN As TreeNode
         ' Rewrites the whole list. With nothing checked, the file is left empty.
-        fName = Application.StartupPath & "\cfg\MyList.txt"
+        fName = Application.StartupPath & "\cfg\mylist.txt"
         fs = New FileStream(fName, FileMode.Create, FileAccess.Write, FileShare.ReadWrite)
         Writer = New StreamWriter(fs)
 

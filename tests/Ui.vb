@@ -40,6 +40,30 @@ Module Ui
         Return f
     End Function
 
+    ''' <summary>cfg\myrominfo.txt with a parent, its clone, a 2-way and a trackball game.</summary>
+    Sub WriteGames()
+        WriteCfg("myrominfo.txt",
+                 "name=puckman", "puckman", "PuckMan", "joy4way", "puckman",
+                 "name=puckman", "pacman", "Pac-Man", "joy4way", "puckman",
+                 "name=galaga", "galaga", "Galaga", "joy2way", "galaga",
+                 "name=centiped", "centiped", "Centipede", "trackball", "centiped")
+    End Sub
+
+    Function Restart(ByVal f As Form) As ultraconfig
+        f.Close()
+        Return StartForm()
+    End Function
+
+    ''' <summary>The texts of the checked (or all) top nodes of a tree.</summary>
+    Function Texts(ByVal tv As TreeView, Optional ByVal checkedOnly As Boolean = False) As String()
+        Return tv.Nodes.Cast(Of TreeNode).Where(Function(n) n.Checked Or Not checkedOnly).Select(Function(n) n.Text).ToArray()
+    End Function
+
+    ''' <summary>A click on a control that has no PerformClick, such as a check box or picture.</summary>
+    Sub UserClick(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Runs act and closes every window it opens besides the forms already open.</summary>
     Sub ClosingDialogs(ByVal act As Action)
         Dim t As New Timer With {.Interval = 200}

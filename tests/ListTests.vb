@@ -1,0 +1,93 @@
+Public Class ListTests
+    Public Sub New()
+        ResetCfg()
+        WriteGames()
+    End Sub
+
+    <Fact>
+    Public Sub MainFilterUnchecksGamesAndKeepsThemUnchecked()
+        Dim f As ultraconfig = StartForm()
+        f.TabControl1.SelectedTab = f.TabPage2
+        Assert.Equal(4, Texts(f.tvMainList, True).Length)
+        f.txtFilter.Text = "gal"
+        ClosingDialogs(Sub() f.btnFilter.PerformClick())
+        Assert.Equal({"PuckMan", "Pac-Man", "Centipede"}, Texts(f.tvMainList, True))
+        ClosingDialogs(Sub() f.btnClones.PerformClick())
+        Assert.Equal({"PuckMan", "Centipede"}, Texts(f.tvMainList, True))
+        Assert.Equal({"joy2way", "joy4way", "trackball"}, f.cbControllers.Items.Cast(Of String))
+        f.cbControllers.Text = "trackball"
+        ClosingDialogs(Sub() f.btnFilterByController.PerformClick())
+        Assert.Equal({"PuckMan"}, Texts(f.tvMainList, True))
+        Assert.Equal({"name=puckman", "puckman", "PuckMan", "joy4way", "puckman"}, File.ReadAllLines(Cfg("mylist.txt")))
+        f = Restart(f)
+        Assert.Equal({"PuckMan"}, Texts(f.tvMainList, True))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CategoriesHideAndMoveAndKeepTheirOrder()
+        WriteCfg("category.txt", "Maze", "2", "1", "Shooter", "1", "1", "Sports", "1", "1")
+        Dim f As ultraconfig = StartForm()
+        f.TabControl1.SelectedTab = f.TabPage2
+        ' Under Mono a check box click raises AfterCheck before MouseDown selects the node.
+        f.TreeView2.Nodes(1).Checked = False
+        Assert.Equal({"Maze", "*Shooter", "Sports"}, Texts(f.TreeView2))
+        Assert.Equal("2 categories available in ultrastyle", f.Label41.Text)
+        f.TreeView2.SelectedNode = f.TreeView2.Nodes(2)
+        f.Button6.PerformClick()
+        Assert.Equal({"Maze", "Sports", "*Shooter"}, Texts(f.TreeView2))
+        f.TreeView2.SelectedNode = f.TreeView2.Nodes(0)
+        f.Button7.PerformClick()
+        Assert.Equal({"Sports", "Maze", "*Shooter"}, Texts(f.TreeView2))
+        Assert.Equal({"Sports", "1", "1", "Maze", "2", "1", "*Shooter", "1", "1"}, File.ReadAllLines(Cfg("category.txt")))
+        f = Restart(f)
+        Assert.Equal({"Sports", "Maze"}, Texts(f.TreeView2, True))
+        Assert.Equal({"Sports", "Maze"}, f.ComboBox16.Items.Cast(Of String))
+        Assert.Equal("2 categories available in ultrastyle", f.Label41.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TickedFavoritesAndAutoPlayGamesComeBack()
+        WriteCfg("favorites.ini", "name=centiped", "centiped", "Centipede", "trackball", "centiped")
+        Dim f As ultraconfig = StartForm()
+        f.TabControl1.SelectedTab = f.TabPage7
+        f.TreeView1.Nodes(2).Checked = True
+        Assert.Equal({"*Galaga", "*Centipede"}, Texts(f.TreeView1, True))
+        Assert.Equal("2 games available in favorites", f.Label35.Text)
+        Assert.Equal({"name=galaga", "galaga", "Galaga", "joy2way", "galaga",
+                      "name=centiped", "centiped", "Centipede", "trackball", "centiped"}, File.ReadAllLines(Cfg("favorites.ini")))
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.TreeView3.Nodes(2).Checked = True
+        Assert.Equal({"0", "5", "galaga"}, File.ReadAllLines(Cfg("AutoPlay.txt")))
+        f = Restart(f)
+        Assert.Equal({"*Galaga", "*Centipede"}, Texts(f.TreeView1, True))
+        Assert.Equal({"*Galaga"}, Texts(f.TreeView3, True))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExternalExesTextComesBack()
+        Dim f As ultraconfig = StartForm()
+        f.TextBox28.Text = "Emulators" & vbCrLf & "Nes"
+        Assert.Equal(f.TextBox28.Text, File.ReadAllText(Cfg("other.txt")))
+        f = Restart(f)
+        Assert.Equal("Emulators" & vbCrLf & "Nes", f.TextBox28.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FontColourComesBackAsSaved()
+        SetConfigLine(15, "10")
+        SetConfigLine(16, "20")
+        SetConfigLine(17, "30")
+        Dim f As ultraconfig = StartForm()
+        f.TabControl1.SelectedTab = f.TabPage1
+        ' The colour dialog is closed without a choice, so the shown colour is saved again.
+        ClosingDialogs(Sub() UserClick(f.PictureBox1))
+        Assert.Equal({"10", "20", "30"}, {ConfigLine(15), ConfigLine(16), ConfigLine(17)})
+        f = Restart(f)
+        Assert.Equal(Color.FromArgb(10, 20, 30).ToArgb(), f.PictureBox1.BackColor.ToArgb())
+        f.Close()
+    End Sub
+End Class
