@@ -49,6 +49,11 @@ Module Ui
                  "name=centiped", "centiped", "Centipede", "trackball", "centiped")
     End Sub
 
+    ''' <summary>The stubs folder, which the test command puts on PATH.</summary>
+    Function Stubs() As String
+        Return Environment.GetEnvironmentVariable("PATH").Split(":"c).First(Function(d) File.Exists(Path.Combine(d, "command.com")))
+    End Function
+
     Function Restart(ByVal f As Form) As ultraconfig
         f.Close()
         Return StartForm()
