@@ -224,17 +224,17 @@ Partial Public Class ultraconfig
             SaveConfig()
         End If
     End Sub
-    Private Sub ConfigChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.Click, ComboBox23.SelectedIndexChanged, ComboBox19.SelectedIndexChanged, TextBox7.TextChanged, ComboBox21.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, ComboBox25.SelectedIndexChanged, ComboBox1.SelectedIndexChanged, TextBox8.TextChanged, TextBox23.TextChanged, TextBox22.TextChanged, TextBox13.TextChanged, TextBox14.TextChanged
+    Private Sub ConfigChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.Click, ComboBox23.SelectedIndexChanged, ComboBox19.SelectedIndexChanged, TextBox7.TextChanged, ComboBox21.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, ComboBox25.SelectedIndexChanged, ComboBox1.SelectedIndexChanged, TextBox8.TextChanged, TextBox23.TextChanged, TextBox22.TextChanged, TextBox13.TextChanged, TextBox14.TextChanged, Wbox.TextChanged, Hbox.TextChanged
         If LoadFinish = True Then
             SaveConfig()
         End If
     End Sub
 
     ''' <summary>
-    ''' These boxes are saved with the autoplay game list through SaveAutoPlay, not with the main
+    ''' This box is saved with the autoplay game list through SaveAutoPlay, not with the main
     ''' config.
     ''' </summary>
-    Private Sub AutoPlayTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Hbox.TextChanged, Wbox.TextChanged, TextBox15.TextChanged
+    Private Sub AutoPlayTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged
         If LoadFinish = True Then
             SaveAutoPlay()
         End If

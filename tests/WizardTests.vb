@@ -50,3 +50,72 @@ Public Class WizardTests
         f.Close()
     End Sub
 End Class
+
+Public Class WizardPageTests
+    Public Sub New()
+        ResetCfg()
+    End Sub
+
+    <Fact>
+    Public Sub NextAndBackWalkTheSteps()
+        Dim f As ultraconfig = StartForm()
+        Dim shown As New List(Of String)
+        For i As Integer = 1 To 4
+            f.Button35.PerformClick()
+            shown.Add(f.Label8.Text)
+        Next
+        Assert.Equal({"Step 1.   MAME/M³² generated files", "Step 2.   MyRomInfo", "Step 3.   CatConfig", "Step 4.   Set your Preferences"}, shown)
+        Assert.Equal("Finish", f.Button35.Text)
+        Assert.True(f.CheckBox20.Visible)
+        f.Button2.PerformClick()
+        Assert.Equal("Step 3.   CatConfig", f.Label8.Text)
+        Assert.True(f.GroupBox33.Visible)
+        Assert.Equal("Next  >", f.Button35.Text)
+        f.Button2.PerformClick()
+        Assert.True(f.GroupBox32.Visible)
+        Assert.False(f.GroupBox33.Visible)
+        f.Button2.PerformClick()
+        Assert.True(f.GroupBox30.Visible)
+        Assert.False(f.GroupBox32.Visible)
+        f.Button2.PerformClick()
+        Assert.Equal("Welcome to the Setup Wizard", f.Label8.Text)
+        Assert.True(f.GroupBox23.Visible)
+        Assert.False(f.Button2.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddedRomsAndNewMameDeleteTheListsToRebuild()
+        For Each name As String In {"li.txt", "sets.txt", "myrominfo.txt", "catlist.txt", "category.txt"}
+            WriteCfg(name, "x")
+        Next
+        Dim f As ultraconfig = StartForm()
+        f.RadioButton7.Checked = True
+        f.Button35.PerformClick()
+        Assert.Equal({"AutoPlay.txt", "config.ini", "li.txt", "other.txt"},
+                     Directory.GetFiles(Cfg("")).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n, StringComparer.Ordinal))
+        f.Button2.PerformClick()
+        f.RadioButton8.Checked = True
+        f.Button35.PerformClick()
+        Assert.False(File.Exists(Cfg("li.txt")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HiddenWizardStaysHiddenUntilShownAgain()
+        Dim f As ultraconfig = StartForm()
+        For i As Integer = 1 To 4
+            f.Button35.PerformClick()
+        Next
+        f.CheckBox20.Checked = True
+        ClosingDialogs(Sub() f.Button35.PerformClick())
+        Assert.False(f.TabControl1.TabPages.Contains(f.TabPage0))
+        Assert.True(File.Exists(Cfg("sw")))
+        f = Restart(f)
+        Assert.Equal("Config", f.TabControl1.TabPages(0).Text)
+        Assert.False(f.CheckBox21.Checked)
+        ClosingDialogs(Sub() UserClick(f.CheckBox21))
+        Assert.False(File.Exists(Cfg("sw")))
+        f.Close()
+    End Sub
+End Class
