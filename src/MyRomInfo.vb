@@ -27,10 +27,9 @@ Module MyRomInfo
 
         Dim sw As New StreamWriter(cfg & "myrominfo.txt")
         Dim game As Hashtable = Nothing
-        Dim reader As XmlReader = Nothing
         If File.ReadAllText(cfg & "li.txt").TrimStart().StartsWith("<") Then
             ' -listxml: a DOCTYPE with an inline DTD comes first.
-            reader = XmlReader.Create(cfg & "li.txt", New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Parse})
+            Dim reader As XmlReader = XmlReader.Create(cfg & "li.txt", New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Parse})
             Dim doc As New XmlDocument
             doc.Load(reader)
             For Each node As XmlElement In doc.GetElementsByTagName("game")
