@@ -26,7 +26,7 @@ Module Ui
     Sub SetConfigLine(ByVal n As Integer, ByVal value As String)
         Dim lines() As String = File.ReadAllLines(Cfg("config.ini"))
         lines(n - 1) = value
-        File.WriteAllLines(Cfg("config.ini"), lines)
+        WriteCfg("config.ini", lines)
     End Sub
 
     Function ConfigLine(ByVal n As Integer) As String
