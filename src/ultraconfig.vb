@@ -781,6 +781,7 @@ Partial Public Class ultraconfig
         '
         'Hbox
         '
+        Me.Hbox.Enabled = False
         Me.Hbox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Hbox.Location = New System.Drawing.Point(136, 72)
         Me.Hbox.Name = "Hbox"
@@ -798,6 +799,7 @@ Partial Public Class ultraconfig
         '
         'Wbox
         '
+        Me.Wbox.Enabled = False
         Me.Wbox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wbox.Location = New System.Drawing.Point(40, 72)
         Me.Wbox.Name = "Wbox"

@@ -37,6 +37,17 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub PresetResolutionSurvivesOtherSaves()
+        Dim f As ultraconfig = StartForm()
+        Assert.False(f.Wbox.Enabled)
+        f.ComboBox22.SelectedItem = "X-Arcade"
+        Assert.Equal({"800", "600"}, ConfigLines(1, 2))
+        f = Restart(f)
+        Assert.True(f.RB2.Checked)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub OptionCheckBoxAndComboAreWritten()
         Dim f As ultraconfig = StartForm()
         UserClick(f.CheckBox1)
