@@ -209,8 +209,8 @@ Partial Public Class ultraconfig
         End If
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged, ComboBox7.SelectedIndexChanged, ComboBox8.SelectedIndexChanged, ComboBox26.SelectedIndexChanged
-        ' These four combos also wait for Preset to be False, so they can be set in a batch
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged, ComboBox3.SelectedIndexChanged, ComboBox4.SelectedIndexChanged, ComboBox5.SelectedIndexChanged, ComboBox6.SelectedIndexChanged, ComboBox7.SelectedIndexChanged, ComboBox8.SelectedIndexChanged, ComboBox9.SelectedIndexChanged, ComboBox10.SelectedIndexChanged, ComboBox11.SelectedIndexChanged, ComboBox12.SelectedIndexChanged, ComboBox20.SelectedIndexChanged, ComboBox26.SelectedIndexChanged
+        ' All thirteen key combos also wait for Preset to be False, so they can be set in a batch
         ' without one save per change. The combos in ConfigChanged save on every change once
         ' loading has finished.
         If LoadFinish = True And Preset = False Then

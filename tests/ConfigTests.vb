@@ -48,6 +48,15 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub CustomKeyIsWrittenAsItsKeyCode()
+        Dim f As ultraconfig = StartForm()
+        f.ComboBox22.SelectedItem = "Custom"
+        f.ComboBox12.SelectedItem = "4"
+        Assert.Equal("5", ConfigLine(40))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub OptionCheckBoxAndComboAreWritten()
         Dim f As ultraconfig = StartForm()
         UserClick(f.CheckBox1)
