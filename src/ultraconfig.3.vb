@@ -224,7 +224,7 @@ Partial Public Class ultraconfig
             SaveConfig()
         End If
     End Sub
-    Private Sub ConfigChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.Click, ComboBox23.SelectedIndexChanged, ComboBox19.SelectedIndexChanged, TextBox7.TextChanged, ComboBox21.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, ComboBox25.SelectedIndexChanged, ComboBox1.SelectedIndexChanged, TextBox8.TextChanged, TextBox23.TextChanged, TextBox22.TextChanged, TextBox13.TextChanged, TextBox14.TextChanged, Wbox.TextChanged, Hbox.TextChanged
+    Private Sub ConfigChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.Click, ComboBox23.SelectedIndexChanged, ComboBox19.SelectedIndexChanged, TextBox7.TextChanged, ComboBox21.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, ComboBox25.SelectedIndexChanged, ComboBox1.SelectedIndexChanged, TextBox8.TextChanged, TextBox23.TextChanged, TextBox22.TextChanged, TextBox13.TextChanged, TextBox14.TextChanged, Wbox.TextChanged, Hbox.TextChanged, TextBox1.TextChanged, TextBox4.TextChanged, TextBox3.TextChanged, TextBox9.TextChanged, TextBox16.TextChanged, TextBox17.TextChanged, TextBox18.TextChanged, TextBox19.TextChanged, TextBox21.TextChanged, TextBox25.TextChanged, TextBox26.TextChanged
         If LoadFinish = True Then
             SaveConfig()
         End If

@@ -57,6 +57,16 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub TypedMamePathIsWrittenAndComesBack()
+        Dim f As ultraconfig = StartForm()
+        f.TextBox1.Text = "D:\emu\mame\"
+        Assert.Equal("D:\emu\mame\", ConfigLine(3))
+        f = Restart(f)
+        Assert.Equal("D:\emu\mame\", f.TextBox1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub OptionCheckBoxAndComboAreWritten()
         Dim f As ultraconfig = StartForm()
         UserClick(f.CheckBox1)
