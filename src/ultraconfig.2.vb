@@ -17,26 +17,7 @@ Partial Public Class ultraconfig
         ' not save half-loaded values.
         LoadFinish = False
 
-        FillTree1and3and4(TreeView1)
-        FillFavs()
-        TreeView1.SelectedNode = TreeView1.TopNode
-
-        FillTree2()
-        TreeView2.SelectedNode = TreeView2.TopNode
-
-        FillTree1and3and4(TreeView3)
-        FillAP()
-        TreeView3.SelectedNode = TreeView3.TopNode
-
-        FillTree1and3and4(tvMainList)
-        tvMainList.SelectedNode = tvMainList.TopNode
-        CheckTV()
-
-        GetControllerTypes()
-
-        ' Selects the first controller type so the box does not open with nothing chosen; an empty
-        ' list is left unselected.
-        If cbControllers.Items.Count > 0 Then cbControllers.SelectedIndex = 0
+        FillLists()
 
         ' Read Config.ini
         Dim sFilePath As String = Application.StartupPath + "\cfg\config.ini"
@@ -167,6 +148,35 @@ Partial Public Class ultraconfig
         ' From here on every handler that checks LoadFinish saves its change straight away.
         LoadFinish = True
 
+    End Sub
+
+    ''' <summary>
+    ''' Fills the game trees, the categories and the controller types from the cfg files, at load
+    ''' and again when the Setup Wizard has rebuilt myrominfo.txt. LoadFinish is False meanwhile.
+    ''' </summary>
+    Private Sub FillLists()
+        FillTree1and3and4(TreeView1)
+        FillFavs()
+        ' The selection is set after each fill, so it lands on a node of the newly filled
+        ' tree.
+        TreeView1.SelectedNode = TreeView1.TopNode
+
+        FillTree2()
+        TreeView2.SelectedNode = TreeView2.TopNode
+
+        FillTree1and3and4(TreeView3)
+        FillAP()
+        TreeView3.SelectedNode = TreeView3.TopNode
+
+        FillTree1and3and4(tvMainList)
+        tvMainList.SelectedNode = tvMainList.TopNode
+        CheckTV()
+
+        GetControllerTypes()
+
+        ' Selects the first controller type so the box does not open with nothing chosen; an empty
+        ' list is left unselected.
+        If cbControllers.Items.Count > 0 Then cbControllers.SelectedIndex = 0
     End Sub
 
 #End Region

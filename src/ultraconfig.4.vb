@@ -231,16 +231,7 @@ Partial Public Class ultraconfig
             ' then returns to True. Code that reads it can tell that selection changes during this
             ' block come from the reload.
             LoadFinish = False
-            FillTree1and3and4(TreeView1)
-            Call FillFavs()
-            ' The selection is set after each fill, so it lands on a node of the newly filled
-            ' tree.
-            TreeView1.SelectedNode = TreeView1.TopNode
-            FillTree2()
-            TreeView2.SelectedNode = TreeView2.TopNode
-            FillTree1and3and4(TreeView3)
-            Call FillAP()
-            TreeView3.SelectedNode = TreeView3.TopNode
+            FillLists()
             LoadFinish = True
         End If
     End Sub

@@ -51,6 +51,8 @@ Public Class MyRomInfoTests
         ClosingDialogs(Sub() f.Button38.PerformClick())
         Assert.Equal(Expected, File.ReadAllLines(Cfg("myrominfo.txt")))
         Assert.Equal({"PuckMan (Japan set 1)", "Pac-Man (Midway)"}, f.TreeView1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal({"PuckMan (Japan set 1)", "Pac-Man (Midway)"}, Texts(f.tvMainList, True))
+        Assert.Equal({"", "joy4way"}, f.cbControllers.Items.Cast(Of String))
         Assert.Equal(25, f.ProgressBar1.Value)
         f.Close()
     End Sub
