@@ -457,6 +457,7 @@ Partial Public Class ultraconfig
         TCNum = 0
         CNum = 0
         If lmyfile1.Exists Then
+            TreeView2.Enabled = True
             'go and open "category.txt" to pick out all of the categories
             filename1 = Application.StartupPath & "\cfg\category.txt"
             Dim fs1 As New FileStream(filename1, FileMode.Open, FileAccess.Read, FileShare.Read)

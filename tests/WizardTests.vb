@@ -34,6 +34,8 @@ Public Class WizardTests
         Assert.Equal({"Maze", "2", "1", "Shooter / Flying", "1", "1", "Shooter / Walking", "1", "1"},
                      f.TreeView2.Nodes.Cast(Of TreeNode).SelectMany(Function(n) {n.Text, n.Nodes(0).Text, n.Nodes(1).Text}))
         Assert.Equal("3 categories available in ultrastyle", f.Label41.Text)
+        f.TreeView2.Nodes(1).Checked = False
+        Assert.Equal("*Shooter / Flying", File.ReadAllLines(Cfg("category.txt"))(3))
         f.Close()
     End Sub
 
