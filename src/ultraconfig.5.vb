@@ -396,7 +396,10 @@ Partial Public Class ultraconfig
         'fill the treeview with the games from the rom info list.
         Dim sname1 As String = Application.StartupPath & "\cfg\myrominfo.txt"
         Dim lmyfile1 As New FileInfo(sname1)
+        ' Each fill starts from an empty tree, with its count of checked games at zero.
+        TV.Nodes.Clear()
         If TV Is TreeView1 Then Fnum = 0
+        If TV Is TreeView3 Then Ac = 0
         tgnum = 0  'Total number of games
         If lmyfile1.Exists Then
             'go and open "myrominfo.txt" to pick out all of the gamenames
@@ -416,8 +419,6 @@ Partial Public Class ultraconfig
                 direname = sr1.ReadLine            'dirname
 
                 With TV
-                    ' Nodes are appended without clearing the tree, so each call adds a full set
-                    ' of games.
                     myTreeViewItem = .Nodes.Add(longname)
                     ' Child order is fixed: 0 is the short name and 1 is the first line of the
                     ' record. FillFavs, FillAP, SaveFav and SaveAutoPlay all index children by
@@ -443,7 +444,7 @@ Partial Public Class ultraconfig
                 Count()
             End If
         Else
-            ' A missing myrominfo.txt leaves the tree as it was, with tgnum and Fnum at zero.
+            ' A missing myrominfo.txt leaves the tree empty, with tgnum and Fnum at zero.
             Exit Function
 
         End If
@@ -456,6 +457,10 @@ Partial Public Class ultraconfig
         Dim lmyfile1 As New FileInfo(sname1)
         TCNum = 0
         CNum = 0
+        TreeView2.Nodes.Clear()
+        ' The list is filled anew, and the chosen sub-category is chosen again below.
+        Dim Chosen As String = ComboBox16.Text
+        ComboBox16.Items.Clear()
         If lmyfile1.Exists Then
             TreeView2.Enabled = True
             'go and open "category.txt" to pick out all of the categories
@@ -501,6 +506,7 @@ Partial Public Class ultraconfig
             End While
             sr1.Close()
             fs1.Close()
+            ComboBox16.Text = Chosen
         Else
             ' With the tree disabled, SaveCat skips writing, so a missing category.txt is not
             ' replaced by an empty one.

@@ -56,4 +56,24 @@ Public Class MyRomInfoTests
         Assert.Equal(25, f.ProgressBar1.Value)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub SecondRunOfButton38ListsEachGameOnce()
+        WriteListXml()
+        WriteCfg("myrominfo.txt", Expected)
+        WriteCfg("favorites.ini", Expected.Take(5).ToArray())
+        WriteCfg("AutoPlay.txt", "1", "5", "puckman")
+        WriteCfg("category.txt", "Maze", "2", "1")
+        SetConfigLine(24, "Maze")
+        Dim f As ultraconfig = StartForm()
+        f.Button35.PerformClick()
+        f.Button35.PerformClick()
+        ClosingDialogs(Sub() f.Button38.PerformClick())
+        Assert.Equal({"*PuckMan (Japan set 1)", "*Pac-Man (Midway)"}, Texts(f.TreeView1))
+        Assert.Equal("2 games available in favorites", f.Label35.Text)
+        Assert.Equal("2 games available for AutoPlay", f.Label51.Text)
+        Assert.Equal({"Maze"}, f.ComboBox16.Items.Cast(Of String))
+        Assert.Equal("Maze", f.ComboBox16.Text)
+        f.Close()
+    End Sub
 End Class
