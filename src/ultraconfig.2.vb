@@ -352,9 +352,9 @@ Partial Public Class ultraconfig
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         ColorDialog1.FullOpen = True
-        ' The dialog starts at the saved font colour. Its result is not checked, so Cancel returns
+        ' The dialog starts at the box's own colour. Its result is not checked, so Cancel returns
         ' that starting colour, which is still shown and saved.
-        ColorDialog1.Color = Color.FromArgb(FontR, FontG, FontB)
+        ColorDialog1.Color = PictureBox1.BackColor
         'Show the dialog.
         ColorDialog1.ShowDialog()
         PictureBox1.BackColor = ColorDialog1.Color
@@ -367,7 +367,7 @@ Partial Public Class ultraconfig
     End Sub
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = Color.FromArgb(FontR, FontG, FontB)
+        ColorDialog1.Color = PictureBox5.BackColor
         'Show the dialog.
         ColorDialog1.ShowDialog()
         PictureBox5.BackColor = ColorDialog1.Color

@@ -81,13 +81,26 @@ Public Class ListTests
         SetConfigLine(15, "10")
         SetConfigLine(16, "20")
         SetConfigLine(17, "30")
+        SetConfigLine(19, "40")
+        SetConfigLine(20, "50")
+        SetConfigLine(21, "60")
         Dim f As ultraconfig = StartForm()
         f.TabControl1.SelectedTab = f.TabPage1
-        ' The colour dialog is closed without a choice, so the shown colour is saved again.
+        ' A colour dialog closed without a choice leaves its box's own colour, which is saved again.
+        ClosingDialogs(Sub() UserClick(f.PictureBox5))
+        Assert.Equal({"40", "50", "60"}, {ConfigLine(19), ConfigLine(20), ConfigLine(21)})
+        ' A pick made in the open dialog is kept when the dialog is next closed without one.
+        Dim pick As New Timer With {.Interval = 100}
+        AddHandler pick.Tick, Sub()
+                                  pick.Stop()
+                                  f.ColorDialog1.Color = Color.FromArgb(70, 80, 90)
+                              End Sub
+        pick.Start()
         ClosingDialogs(Sub() UserClick(f.PictureBox1))
-        Assert.Equal({"10", "20", "30"}, {ConfigLine(15), ConfigLine(16), ConfigLine(17)})
+        ClosingDialogs(Sub() UserClick(f.PictureBox1))
+        Assert.Equal({"70", "80", "90"}, {ConfigLine(15), ConfigLine(16), ConfigLine(17)})
         f = Restart(f)
-        Assert.Equal(Color.FromArgb(10, 20, 30).ToArgb(), f.PictureBox1.BackColor.ToArgb())
+        Assert.Equal(Color.FromArgb(70, 80, 90).ToArgb(), f.PictureBox1.BackColor.ToArgb())
         f.Close()
     End Sub
 End Class
