@@ -274,10 +274,10 @@ Partial Public Class ultraconfig
 
 
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ' A node must be selected. Clone is called before any check, so no selection throws
-        ' outside the Try.
+        ' With no node selected there is nothing to move.
         Dim strTempName As TreeNode
         strTempName = TreeView2.SelectedNode
+        If strTempName Is Nothing Then Exit Sub
         Dim nodetomove As TreeNode = strTempName.Clone()
         ' Only top-level categories move; child nodes are ignored.
         If TreeView2.SelectedNode.Parent Is Nothing Then
@@ -300,6 +300,7 @@ Partial Public Class ultraconfig
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim strTempName As TreeNode
         strTempName = TreeView2.SelectedNode
+        If strTempName Is Nothing Then Exit Sub
         Dim nodetomove As TreeNode = strTempName.Clone()
         If TreeView2.SelectedNode.Parent Is Nothing Then
             Try

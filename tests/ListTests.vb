@@ -39,6 +39,9 @@ Public Class ListTests
         f.TreeView2.SelectedNode = f.TreeView2.Nodes(0)
         f.Button7.PerformClick()
         Assert.Equal({"Sports", "Maze", "*Shooter"}, Texts(f.TreeView2))
+        f.TreeView2.SelectedNode = Nothing
+        f.Button6.PerformClick()
+        f.Button7.PerformClick()
         Assert.Equal({"Sports", "1", "1", "Maze", "2", "1", "*Shooter", "1", "1"}, File.ReadAllLines(Cfg("category.txt")))
         f = Restart(f)
         Assert.Equal({"Sports", "Maze"}, Texts(f.TreeView2, True))
