@@ -63,6 +63,10 @@ Partial Public Class ultraconfig
         Dim myProcess As New System.Diagnostics.Process()
         Dim myProcess2 As New System.Diagnostics.Process()
         'Launch li.txt creation
+        If System.IO.Directory.Exists(TextBox1.Text) = False Then
+            MsgBox("Error! LI.txt not created, Please make sure your Path, EXE name and version of MAME/M32 are correct.")
+            Exit Sub
+        End If
         System.Environment.CurrentDirectory = TextBox1.Text
         Dim exeStartInfo As String = TextBox4.Text
         Dim oldsize As Long
@@ -120,7 +124,7 @@ Partial Public Class ultraconfig
         ' This blocks the UI thread until the shell exits. On the non-NT path it is the only wait.
         myProcess.WaitForExit()
         myProcess.Close()
-        ' Only existence is checked, so a file that exists but is empty still counts as created.
+        ' An empty file counts as not created, except for MAME32 outside NT, which is still writing it.
         If System.IO.File.Exists(Application.StartupPath & "\cfg\li.txt") = False Then
             MsgBox("Error! LI.txt not created, Please make sure your Path, EXE name and version of MAME/M32 are correct.")
         ElseIf LCase(exeStartInfo) = "mame32.exe" And OS <> "Win32NT" Then
@@ -135,6 +139,9 @@ Partial Public Class ultraconfig
                 "machine, which does not encounter this problem, or upgrade to XP/2k. Hopefully by the time you finish reading this, " & _
                 "LI.txt will have been created. The only way to check this is to go to the ultrastyle/cfg folder and check the file size, " & _
                 "if it is anything other then 0, the file is done. This may take a few minutes. That folder should be in the taskbar now.", MsgBoxStyle.SystemModal, "Win9x, Mame32, and You...")
+        ElseIf FileLen(Application.StartupPath & "\cfg\li.txt") = 0 Then
+            ' The shell creates the redirect target even when the emulator does not run.
+            MsgBox("Error! LI.txt not created, Please make sure your Path, EXE name and version of MAME/M32 are correct.")
         Else
             ' Each of the four setup steps adds 25, so four successful steps reach 100. Increment
             ' clamps at the bar's Maximum if a step is run again.
@@ -147,6 +154,10 @@ Partial Public Class ultraconfig
     Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Dim myProcess As New System.Diagnostics.Process()
         'Launch sets.txt creation
+        If System.IO.Directory.Exists(TextBox1.Text) = False Then
+            MsgBox("Error! Sets.txt not created, Please make sure your Path, EXE name and version of MAME/M32 are correct.")
+            Exit Sub
+        End If
         System.Environment.CurrentDirectory = TextBox1.Text
         Dim strargs As String
         ' Only the hotfix version runs -verifyroms with no argument. Every other setting passes
@@ -202,6 +213,9 @@ Partial Public Class ultraconfig
                 "machine, which does not encounter this problem, or upgrade to XP/2k. Hopefully by the time you finish reading this, " & _
                 "Sets.txt will have been created. The only way to check this is to go to the ultrastyle/cfg folder and check the file size, " & _
                 "if it is anything other then 0, the file is done. This may take a few minutes. That folder should be in the taskbar now.", MsgBoxStyle.SystemModal, "Win9x, Mame32, and You...")
+        ElseIf FileLen(Application.StartupPath & "\cfg\sets.txt") = 0 Then
+            ' The shell creates the redirect target even when the emulator does not run.
+            MsgBox("Error! Sets.txt not created, Please make sure your Path, EXE name and version of MAME/M32 are correct.")
         Else
             Me.ProgressBar1.Increment(25)
             Me.Label13.Text = Me.ProgressBar1.Value.ToString & "%"

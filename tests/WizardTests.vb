@@ -10,6 +10,18 @@ Public Class WizardTests
         Dim f As ultraconfig = StartForm()
         f.Button35.PerformClick()
         f.TextBox1.Text = Path.Combine(Stubs(), "mame")
+        ' A wrong exe name leaves the lists empty, and neither step counts as done; nor with a
+        ' folder that is not there.
+        f.TextBox4.Text = "nomame.exe"
+        ClosingDialogs(Sub() f.Button36.PerformClick())
+        ClosingDialogs(Sub() f.Button37.PerformClick())
+        Assert.Equal(0, f.ProgressBar1.Value)
+        f.TextBox1.Text = Path.Combine(Stubs(), "nomame")
+        ClosingDialogs(Sub() f.Button36.PerformClick())
+        ClosingDialogs(Sub() f.Button37.PerformClick())
+        Assert.Equal(0, f.ProgressBar1.Value)
+        f.TextBox1.Text = Path.Combine(Stubs(), "mame")
+        f.TextBox4.Text = "mame.exe"
         ClosingDialogs(Sub() f.Button36.PerformClick())
         Assert.Contains("<game name=""starblastj"" cloneof=""starblast"" romof=""starblast"">", File.ReadAllText(Cfg("li.txt")))
         Assert.Equal(25, f.ProgressBar1.Value)
