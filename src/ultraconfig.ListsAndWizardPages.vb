@@ -351,7 +351,7 @@ Partial Public Class ultraconfig
     End Sub
 
 
-#Region "AutoPlay"
+#Region "Favorites"
 
     ''' <summary>
     ''' Only root nodes count. A checked root gets a leading "*" and blue text on itself and its
@@ -511,7 +511,7 @@ Partial Public Class ultraconfig
 
 #End Region
 
-#Region "Category Files"
+#Region "AutoPlay"
 
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         TreeView3.ExpandAll()

@@ -551,7 +551,7 @@ Partial Public Class ultraconfig
 
 #End Region
 
-#Region "Buttons"
+#Region "Event Sounds"
 
     Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
         If CheckBox4.Checked Then
