@@ -163,35 +163,29 @@ Partial Public Class ultraconfig
             Case "big"
                 ComboBox15.Text = "Big"
         End Select
-        's1=game names
-        's2=game side panel
-        's3=actual gaming console
-        's4=bar across the top with time
-        's5=artwork (marquee, ss, title, etc.)
-        's6=game selector top
-        's7=truetype font game names
+        'Skin and sound pack folders, then the event sounds
 
         TextBox13.Text = SkinFolder
         TextBox14.Text = PackFolder
-        If s1 = "1" Then
+        If SoundStartup = "1" Then
             CheckBox4.Checked = True
         End If
-        If s2 = "1" Then
+        If SoundWheelTick = "1" Then
             CheckBox5.Checked = True
         End If
-        If s3 = "1" Then
+        If SoundSwitchCubeArt = "1" Then
             CheckBox6.Checked = True
         End If
-        If s4 = "1" Then
+        If SoundJump = "1" Then
             CheckBox7.Checked = True
         End If
-        If s5 = "1" Then
+        If SoundRunGame = "1" Then
             CheckBox8.Checked = True
         End If
-        If s6 = "1" Then
+        If SoundFinish = "1" Then
             CheckBox10.Checked = True
         End If
-        If s7 = "1" Then
+        If SoundAddFavorites = "1" Then
             CheckBox12.Checked = True
         End If
         'GameSelector 1

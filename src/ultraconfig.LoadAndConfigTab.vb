@@ -80,13 +80,13 @@ Partial Public Class ultraconfig
         CubeSize = sr.ReadLine
         SkinFolder = sr.ReadLine
         PackFolder = sr.ReadLine
-        s1 = sr.ReadLine
-        s2 = sr.ReadLine
-        s3 = sr.ReadLine
-        s4 = sr.ReadLine
-        s5 = sr.ReadLine
-        s6 = sr.ReadLine
-        s7 = sr.ReadLine
+        SoundStartup = sr.ReadLine
+        SoundWheelTick = sr.ReadLine
+        SoundSwitchCubeArt = sr.ReadLine
+        SoundJump = sr.ReadLine
+        SoundRunGame = sr.ReadLine
+        SoundFinish = sr.ReadLine
+        SoundAddFavorites = sr.ReadLine
         MStyle = sr.ReadLine
         MMode = sr.ReadLine
         EventVol = sr.ReadLine
@@ -556,57 +556,57 @@ Partial Public Class ultraconfig
     Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
         If CheckBox4.Checked Then
             ' Stored as the strings "1" and "0", like the other on/off settings.
-            s1 = "1"
+            SoundStartup = "1"
         Else
-            s1 = "0"
+            SoundStartup = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub
     Private Sub CheckBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.Click
         If CheckBox5.Checked Then
-            s2 = "1"
+            SoundWheelTick = "1"
         Else
-            s2 = "0"
+            SoundWheelTick = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub
     Private Sub CheckBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.Click
         If CheckBox6.Checked Then
-            s3 = "1"
+            SoundSwitchCubeArt = "1"
         Else
-            s3 = "0"
+            SoundSwitchCubeArt = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub
     Private Sub CheckBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.Click
         If CheckBox7.Checked Then
-            s4 = "1"
+            SoundJump = "1"
         Else
-            s4 = "0"
+            SoundJump = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub
     Private Sub CheckBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.Click
         If CheckBox8.Checked Then
-            s5 = "1"
+            SoundRunGame = "1"
         Else
-            s5 = "0"
+            SoundRunGame = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub
     Private Sub CheckBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.Click
         If CheckBox10.Checked Then
-            s6 = "1"
+            SoundFinish = "1"
         Else
-            s6 = "0"
+            SoundFinish = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub
     Private Sub CheckBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.Click
         If CheckBox12.Checked Then
-            s7 = "1"
+            SoundAddFavorites = "1"
         Else
-            s7 = "0"
+            SoundAddFavorites = "0"
         End If
         If LoadFinish Then SaveConfig()
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class ultraconfig
     Dim speed As Integer
     Dim ShowGameX As String
     Dim CubeStyle As Integer
-    Dim s1, s2, s3, s4, s5, s6, s7 As String
+    Dim SoundStartup, SoundWheelTick, SoundSwitchCubeArt, SoundJump, SoundRunGame, SoundFinish, SoundAddFavorites As String
     Dim StartUp As String
     Dim ShowClock As String
     Dim ShowCBinfo As String
@@ -181,13 +181,13 @@ Partial Public Class ultraconfig
         Writer.WriteLine(LCase(ComboBox15.Text))
         Writer.WriteLine(TextBox13.Text)
         Writer.WriteLine(TextBox14.Text)
-        Writer.WriteLine(s1)
-        Writer.WriteLine(s2)
-        Writer.WriteLine(s3)
-        Writer.WriteLine(s4)
-        Writer.WriteLine(s5)
-        Writer.WriteLine(s6)
-        Writer.WriteLine(s7)
+        Writer.WriteLine(SoundStartup)
+        Writer.WriteLine(SoundWheelTick)
+        Writer.WriteLine(SoundSwitchCubeArt)
+        Writer.WriteLine(SoundJump)
+        Writer.WriteLine(SoundRunGame)
+        Writer.WriteLine(SoundFinish)
+        Writer.WriteLine(SoundAddFavorites)
         Writer.WriteLine(MStyle)
         Writer.WriteLine(MMode)
         Writer.WriteLine(TextBox22.Text)
