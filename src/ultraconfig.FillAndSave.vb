@@ -135,10 +135,10 @@ Partial Public Class ultraconfig
         If ShowCBinfo = "1" Then
             CheckBox17.Checked = True
         End If
-        TextBox7.Text = Scroll
-        ' With Scroll = 5 the labels read "Up 5 Games" and "Down 5 Games".
-        Label23.Text = "Up " & Scroll.ToString + " Games"
-        Label22.Text = "Down " & Scroll.ToString + " Games"
+        TextBox7.Text = ScrollStep
+        ' With ScrollStep = 5 the labels read "Up 5 Games" and "Down 5 Games".
+        Label23.Text = "Up " & ScrollStep.ToString + " Games"
+        Label22.Text = "Down " & ScrollStep.ToString + " Games"
 
         '6. Cube and Game Choose System
         ComboBox13.Items.Add("Standard Cube")

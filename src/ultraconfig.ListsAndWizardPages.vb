@@ -56,7 +56,7 @@ Partial Public Class ultraconfig
     Dim AllowRemFav As String
     Dim Clones As String
     Dim Rotate As String
-    Dim Scroll As Integer
+    Dim ScrollStep As Integer
     Dim AllowAddFav As String
     Dim CNum As Integer
     Dim Fnum As Integer

@@ -71,7 +71,7 @@ Partial Public Class ultraconfig
         C12in = sr.ReadLine
         C20in = sr.ReadLine
         C26in = sr.ReadLine
-        Scroll = sr.ReadLine
+        ScrollStep = sr.ReadLine
         ACMode = sr.ReadLine
         Zoom = sr.ReadLine
         CubeSpin = sr.ReadLine
@@ -128,7 +128,7 @@ Partial Public Class ultraconfig
         ComboBox1.Text = ChooseFont
 
         ' Lets get the fields primed
-        Call Dump()
+        Call FillKeyCombos()
         Call Fillout()
 
         'Show/Hide tab0
@@ -524,11 +524,11 @@ Partial Public Class ultraconfig
         StatusBar1.Text = "Move Wheel Back to Previous Letter "
     End Sub
     Private Sub ComboBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.GotFocus
-        ' Scroll is read each time focus arrives, so the hint shows the current scroll step.
-        StatusBar1.Text = "Scroll Wheel Down " + Scroll.ToString + " Games"
+        ' ScrollStep is read each time focus arrives, so the hint shows the current scroll step.
+        StatusBar1.Text = "Scroll Wheel Down " + ScrollStep.ToString + " Games"
     End Sub
     Private Sub ComboBox7_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox7.GotFocus
-        StatusBar1.Text = "Scroll Wheel Up " + Scroll.ToString + " Games"
+        StatusBar1.Text = "Scroll Wheel Up " + ScrollStep.ToString + " Games"
     End Sub
     Private Sub ComboBox8_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox8.GotFocus
         StatusBar1.Text = "Adjust Wheel Size"

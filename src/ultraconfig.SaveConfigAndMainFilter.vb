@@ -275,18 +275,18 @@ Partial Public Class ultraconfig
 
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' With no node selected there is nothing to move.
-        Dim strTempName As TreeNode
-        strTempName = TreeView2.SelectedNode
-        If strTempName Is Nothing Then Exit Sub
-        Dim nodetomove As TreeNode = strTempName.Clone()
+        Dim selectedNode As TreeNode
+        selectedNode = TreeView2.SelectedNode
+        If selectedNode Is Nothing Then Exit Sub
+        Dim nodetomove As TreeNode = selectedNode.Clone()
         ' Only top-level categories move; child nodes are ignored.
         If TreeView2.SelectedNode.Parent Is Nothing Then
             Try
-                If Not strTempName.PrevNode Is Nothing Then
+                If Not selectedNode.PrevNode Is Nothing Then
                     ' Moving up: for a node at index 3, the clone goes in at 2 and pushes the
                     ' original to 4, which Remove then deletes. The clone ends at 2.
-                    TreeView2.Nodes.Insert(strTempName.Index - 1, nodetomove)
-                    strTempName.Remove()
+                    TreeView2.Nodes.Insert(selectedNode.Index - 1, nodetomove)
+                    selectedNode.Remove()
                     TreeView2.SelectedNode = nodetomove
                 End If
             Catch ex As Exception
@@ -298,18 +298,18 @@ Partial Public Class ultraconfig
     End Sub
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim strTempName As TreeNode
-        strTempName = TreeView2.SelectedNode
-        If strTempName Is Nothing Then Exit Sub
-        Dim nodetomove As TreeNode = strTempName.Clone()
+        Dim selectedNode As TreeNode
+        selectedNode = TreeView2.SelectedNode
+        If selectedNode Is Nothing Then Exit Sub
+        Dim nodetomove As TreeNode = selectedNode.Clone()
         If TreeView2.SelectedNode.Parent Is Nothing Then
             Try
-                If Not strTempName.NextNode Is Nothing Then
+                If Not selectedNode.NextNode Is Nothing Then
                     ' Moving down needs +2 because the original is still in the list. From index
                     ' 3, the clone goes in at 5, after the next node at 4. Removing the original
                     ' leaves the clone at 4.
-                    TreeView2.Nodes.Insert(strTempName.Index + 2, nodetomove)
-                    strTempName.Remove()
+                    TreeView2.Nodes.Insert(selectedNode.Index + 2, nodetomove)
+                    selectedNode.Remove()
                     TreeView2.SelectedNode = nodetomove
                 End If
             Catch ex As Exception

@@ -6,8 +6,8 @@ Partial Public Class ultraconfig
     Inherits System.Windows.Forms.Form
     Dim OS As String
     ''' <summary>
-    ''' Each CNin holds the saved key code for ComboBoxN. Dump selects the item at the index where
-    ''' myAL holds that value, and leaves the combo as it is when no entry matches.
+    ''' Each CNin holds the saved key code for ComboBoxN. FillKeyCombos selects the item at the index
+    ''' where myAL holds that value, and leaves the combo as it is when no entry matches.
     ''' </summary>
     Dim C2in As Integer
     Dim C3in As Integer
@@ -17,8 +17,8 @@ Partial Public Class ultraconfig
     Dim C7in As Integer
     Dim C8in As Integer
     ''' <summary>
-    ''' This one is a String while the others are Integer, so Dump compares it as text. A saved "07"
-    ''' would not match the "7" entry, although the Integer fields would.
+    ''' This one is a String while the others are Integer, so FillKeyCombos compares it as text. A
+    ''' saved "07" would not match the "7" entry, although the Integer fields would.
     ''' </summary>
     Dim C26in As String
     Dim C9in As Integer
@@ -28,8 +28,8 @@ Partial Public Class ultraconfig
     Dim C20in As Integer
     Dim Wait As Boolean
     ''' <summary>
-    ''' Dump adds to this list without creating it, so an ArrayList must be assigned here before
-    ''' Dump runs.
+    ''' FillKeyCombos adds to this list without creating it, so an ArrayList must be assigned here
+    ''' before FillKeyCombos runs.
     ''' </summary>
     Dim myAL As ArrayList
     Dim Controller As String
@@ -307,7 +307,7 @@ Partial Public Class ultraconfig
     ''' without clearing, so a second call on the same form appends a second copy to myAL and to
     ''' ComboBox22.
     ''' </summary>
-    Function Dump()
+    Function FillKeyCombos()
         myAL.Add("1")
         myAL.Add("2")
         myAL.Add("3")
