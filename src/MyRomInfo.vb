@@ -5,10 +5,10 @@
 ''' description, its control type and the set whose ROMs it uses.
 ''' </summary>
 Module MyRomInfo
-#Region " Public Constants "
+#Region " Constants "
 
-    Private Const co As String = "cloneof"
-    Private Const de As String = "description"
+    Private Const CloneOf As String = "cloneof"
+    Private Const Description As String = "description"
 #End Region
 
     Sub Main()
@@ -35,9 +35,9 @@ Module MyRomInfo
             For Each node As XmlElement In doc.GetElementsByTagName("game")
                 game = New Hashtable
                 game("name") = node.GetAttribute("name")
-                game(co) = node.GetAttribute(co)
+                game(CloneOf) = node.GetAttribute(CloneOf)
                 game("romof") = node.GetAttribute("romof")
-                If node.Item(de) IsNot Nothing Then game(de) = node.Item(de).InnerText
+                If node.Item(Description) IsNot Nothing Then game(Description) = node.Item(Description).InnerText
                 If node.Item("input") IsNot Nothing Then game("control") = node.Item("input").GetAttribute("control")
                 WriteGame(sw, game, mine)
             Next
@@ -71,9 +71,9 @@ Module MyRomInfo
     Sub WriteGame(ByVal sw As StreamWriter, ByVal game As Hashtable, ByVal mine As Hashtable)
         Dim name As String = game("name")
         If Not mine.ContainsKey(name) Then Exit Sub
-        sw.WriteLine("name=" & If(game(co) = "", name, game(co)))
+        sw.WriteLine("name=" & If(game(CloneOf) = "", name, game(CloneOf)))
         sw.WriteLine(name)
-        sw.WriteLine(game(de))
+        sw.WriteLine(game(Description))
         sw.WriteLine(game("control"))
         sw.WriteLine(If(game("romof") = "", name, game("romof")))
     End Sub
