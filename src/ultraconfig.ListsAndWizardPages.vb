@@ -70,11 +70,7 @@ Partial Public Class ultraconfig
 
         OpenFileDialog1.Filter = "Configuration Settings (*.ini)|*.ini"
 
-        Dim V As String
-
-        V = Me.OpenFileDialog1.ShowDialog
-
-        If V = DialogResult.OK Then
+        If Me.OpenFileDialog1.ShowDialog = DialogResult.OK Then
             Me.TextBox20.Text = OpenFileDialog1.FileName
             ' The chosen path becomes the only line of cfg\catpath.ini. FileMode.Create replaces
             ' any earlier file, and the cfg folder must already exist or the FileStream
@@ -652,9 +648,8 @@ Partial Public Class ultraconfig
     End Sub
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
-        Dim x As String
         ' The notice is modal, so the page opens only after it is dismissed.
-        x = MsgBox("I CANNOT accept Credit Card Donations. Thank You.")
+        MsgBox("I CANNOT accept Credit Card Donations. Thank You.")
         System.Diagnostics.Process.Start("https://www.paypal.com/xclick/business=donations%40ultrastyle-home%2eexample&item_name=ultrastyle%20Front%2dend&no_shipping=0&no_note=1&tax=0&currency_code=USD")
     End Sub
 

@@ -252,55 +252,39 @@ Partial Public Class ultraconfig
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         FolderBrowserDialog1.Description = "Path to MAME Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
         ' Stored with a trailing backslash, as the other folder buttons here also do.
-        If dlgresult = vbOK Then TextBox1.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox1.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         FolderBrowserDialog1.Description = "Path to Marquees Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox3.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox3.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         FolderBrowserDialog1.Description = "Path to Snapshots Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox9.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox9.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         FolderBrowserDialog1.Description = "Path to Titles Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox16.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox16.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         FolderBrowserDialog1.Description = "Path to Flyers Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox17.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox17.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         FolderBrowserDialog1.Description = "Path to Cabinets Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox18.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox18.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         FolderBrowserDialog1.Description = "Path to CPanel Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox19.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox19.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub TextBox21_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox21.GotFocus
         StatusBar1.Text = "It's OK to leave this blank. For cocktail mode, use -ROL or -ROR."
     End Sub
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         FolderBrowserDialog1.Description = "Path to Background Skin Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then
             Dim src As String
             Dim srcpos As Integer
             src = FolderBrowserDialog1.SelectedPath
@@ -313,9 +297,7 @@ Partial Public Class ultraconfig
     End Sub
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         FolderBrowserDialog1.Description = "Path to Sound Pack Folder"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then
             Dim src As String
             Dim srcpos As Integer
             src = FolderBrowserDialog1.SelectedPath
@@ -329,18 +311,14 @@ Partial Public Class ultraconfig
     End Sub
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         FolderBrowserDialog1.Description = "Path to Attract Videos"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox25.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox25.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub TextBox25_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox25.GotFocus
         StatusBar1.Text = "Leave this box blank if you have no attract videos"
     End Sub
     Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         FolderBrowserDialog1.Description = "Path to MP3 Directory"
-        Dim dlgresult As String
-        dlgresult = FolderBrowserDialog1.ShowDialog
-        If dlgresult = vbOK Then TextBox26.Text = FolderBrowserDialog1.SelectedPath + "\"
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then TextBox26.Text = FolderBrowserDialog1.SelectedPath + "\"
     End Sub
     Private Sub TextBox26_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.GotFocus
         StatusBar1.Text = "Leave this box blank if you do not wish to have background MP3s"
