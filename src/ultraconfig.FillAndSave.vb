@@ -8,7 +8,7 @@ Partial Public Class ultraconfig
 
     Public Function Fillout()
 
-        Dim filename1, filename2, filename3 As String
+        Dim filename1, filename2 As String
         Dim fs1, fs2, fs3 As FileStream
         Dim sr1, sr2, sr3 As StreamReader
 
@@ -384,7 +384,7 @@ Partial Public Class ultraconfig
         'TV=Treeview to fill using: FillTree1and3and4(Treeview1)
 
         'Fill tree1
-        Dim filename1, gname, fname, answer, longname, direname As String
+        Dim filename1, gname, fname, longname, direname As String
         Dim myTreeViewItem As TreeNode
 
         'fill the treeview with the games from the rom info list.
@@ -514,7 +514,7 @@ Partial Public Class ultraconfig
 
     Public Function CheckTV()
         'Check tvMainList
-        Dim filename1, gname, longname As String
+        Dim filename1, longname As String
         Dim myTreeViewItem As TreeNode
         Dim sname1 As String = Application.StartupPath & "\cfg\mylist.txt"
         Dim lmyfile1 As New FileInfo(sname1)

@@ -61,7 +61,6 @@ Partial Public Class ultraconfig
 
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Dim myProcess As New System.Diagnostics.Process()
-        Dim myProcess2 As New System.Diagnostics.Process()
         'Launch li.txt creation
         If System.IO.Directory.Exists(TextBox1.Text) = False Then
             MsgBox("Error! LI.txt not created, Please make sure your Path, EXE name and version of MAME/M32 are correct.")
@@ -71,7 +70,6 @@ Partial Public Class ultraconfig
         Dim exeStartInfo As String = TextBox4.Text
         Dim oldsize As Long
         Dim newsize As Long
-        Dim myfileinfo As System.IO.FileInfo
         Dim strargs As String
         ' Only these two exact combo texts select -listxml. Any other text, including an empty
         ' one, falls back to -listinfo.
@@ -183,7 +181,6 @@ Partial Public Class ultraconfig
         Dim newsize As Long
         ' FileLen throws if sets.txt has not been created within the one-second pause.
         oldsize = FileLen(Application.StartupPath & "\cfg\sets.txt")
-        Dim fi As System.IO.FileInfo
         If OS = "Win32NT" Then
             Do
                 newsize = oldsize
