@@ -6,7 +6,7 @@ Imports Microsoft.Win32
 Partial Public Class ultraconfig
     Inherits System.Windows.Forms.Form
 
-    Public Function Fillout()
+    Public Sub Fillout()
 
         Dim filename1, filename2 As String
         Dim fs1, fs2, fs3 As FileStream
@@ -328,13 +328,13 @@ Partial Public Class ultraconfig
         ' This box always starts on the first entry; no saved value is read for it.
         ComboBox24.Text = "Hotfix .106 or Newer"
         NEX = 2
-    End Function
+    End Sub
 
     ''' <summary>
     ''' This list of thirteen combo boxes must match the one in EnableCombos. EnableCombos does not
     ''' reset BackColor.
     ''' </summary>
-    Public Function DisableCombos()
+    Public Sub DisableCombos()
         ComboBox2.BackColor = Color.White
         ComboBox3.BackColor = Color.White
         ComboBox4.BackColor = Color.White
@@ -362,9 +362,9 @@ Partial Public Class ultraconfig
         ComboBox10.Enabled = False
         ComboBox12.Enabled = False
         ComboBox26.Enabled = False
-    End Function
+    End Sub
 
-    Public Function EnableCombos()
+    Public Sub EnableCombos()
         ComboBox2.Enabled = True
         ComboBox3.Enabled = True
         ComboBox4.Enabled = True
@@ -378,9 +378,9 @@ Partial Public Class ultraconfig
         ComboBox10.Enabled = True
         ComboBox12.Enabled = True
         ComboBox26.Enabled = True
-    End Function
+    End Sub
 
-    Public Function FillTree1and3and4(ByVal TV As TreeView)
+    Public Sub FillTree1and3and4(ByVal TV As TreeView)
         'TV=Treeview to fill using: FillTree1and3and4(Treeview1)
 
         'Fill tree1
@@ -439,12 +439,12 @@ Partial Public Class ultraconfig
             End If
         Else
             ' A missing myrominfo.txt leaves the tree empty, with tgnum and Fnum at zero.
-            Exit Function
+            Exit Sub
 
         End If
-    End Function
+    End Sub
 
-    Public Function FillTree2()
+    Public Sub FillTree2()
         Dim filename1 As String
         Dim myTreeViewItem As TreeNode
         Dim sname1 As String = Application.StartupPath & "\cfg\category.txt"
@@ -510,9 +510,9 @@ Partial Public Class ultraconfig
         Label40.Text = TCNum.ToString + " categories total"
         Label41.Text = CNum.ToString + " categories available in ultrastyle"
 
-    End Function
+    End Sub
 
-    Public Function CheckTV()
+    Public Sub CheckTV()
         'Check tvMainList
         Dim filename1, longname As String
         Dim myTreeViewItem As TreeNode
@@ -564,9 +564,9 @@ Partial Public Class ultraconfig
             Wait = False
             lblGamesLeft.Text = cnt.ToString & " Games Checked"
         End If
-    End Function
+    End Sub
 
-    Public Function FillFavs()
+    Public Sub FillFavs()
         'Fill out favorites
         Dim filename1, gname As String
         Dim myTreeViewItem As TreeNode
@@ -607,9 +607,9 @@ Partial Public Class ultraconfig
         ' Fnum is shown as it is held; this method does not change it.
         Label34.Text = tgnum.ToString & " games total"
         Label35.Text = Fnum.ToString & " games available in favorites"
-    End Function
+    End Sub
 
-    Public Function FillAP()
+    Public Sub FillAP()
         Dim filename As String = Application.StartupPath & "\cfg\AutoPlay.txt"
         ' FileMode.Open throws FileNotFoundException when AutoPlay.txt is missing, and no
         ' existence check is made here.
@@ -651,10 +651,10 @@ Partial Public Class ultraconfig
             TextBox15.Enabled = False
         End If
 
-    End Function
+    End Sub
 
     'Fills out listbox items
-    Public Function FillList()
+    Public Sub FillList()
         'Add items to listbox.
         ListBox1.Items.Add("Paths")
         ListBox1.Items.Add("Controls")
@@ -663,9 +663,9 @@ Partial Public Class ultraconfig
         ListBox1.Items.Add("Show / Hide")
         ListBox1.Items.Add("Startup / Shutdown")
         ListBox1.SelectedIndex = 0
-    End Function
+    End Sub
 
-    Public Function SaveFav()
+    Public Sub SaveFav()
         'save the favorites in treeview1
         Dim tname As String = Application.StartupPath & "\cfg\favorites.ini"
         ' FileMode.Create truncates the file. With no starred games, favorites.ini is left empty
@@ -698,9 +698,9 @@ Partial Public Class ultraconfig
         sw1.Flush()
         sw1.Close()
         fs4.Close()
-    End Function
+    End Sub
 
-    Public Function SaveCat()
+    Public Sub SaveCat()
         'save the categories in treeview2
         If TreeView2.Enabled = True Then
             Dim cname As String = Application.StartupPath & "\cfg\category.txt"
@@ -721,9 +721,9 @@ Partial Public Class ultraconfig
             'dont save categories
         End If
 
-    End Function
+    End Sub
 
-    Public Function SaveAutoPlay()
+    Public Sub SaveAutoPlay()
         Dim tname As String = Application.StartupPath & "\cfg\AutoPlay.txt"
         Dim fs6 As New FileStream(tname, FileMode.Create, FileAccess.Write, FileShare.ReadWrite)
         Dim sw3 As New StreamWriter(fs6)
@@ -747,6 +747,6 @@ Partial Public Class ultraconfig
         sw3.Flush()
         sw3.Close()
         fs6.Close()
-    End Function
+    End Sub
 
 End Class

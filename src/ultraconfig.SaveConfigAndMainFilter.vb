@@ -63,7 +63,7 @@ Partial Public Class ultraconfig
     ''' so the last saved settings survive a failed write. FileCopy throws if config.ini does not
     ''' exist yet.
     ''' </summary>
-    Function SaveConfig()
+    Sub SaveConfig()
         'this function saves the config to file
         FileCopy(Application.StartupPath & "\cfg\config.ini", Application.StartupPath & "\cfg\config.bak")
         Dim fName As String
@@ -203,8 +203,8 @@ Partial Public Class ultraconfig
         Writer.Flush()
         Writer.Close()
         fs.Close()
-    End Function
-    Function SaveOther()
+    End Sub
+    Sub SaveOther()
         Dim fName As String
         Dim fs As FileStream
         Dim Writer As StreamWriter
@@ -218,7 +218,7 @@ Partial Public Class ultraconfig
         Writer.Flush()
         Writer.Close()
         fs.Close()
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Clears the status bar when any of these controls loses focus.

@@ -304,7 +304,7 @@ Partial Public Class ultraconfig
     ''' without clearing, so a second call on the same form appends a second copy to myAL and to
     ''' ComboBox22.
     ''' </summary>
-    Function FillKeyCombos()
+    Sub FillKeyCombos()
         myAL.Add("1")
         myAL.Add("2")
         myAL.Add("3")
@@ -505,6 +505,6 @@ Partial Public Class ultraconfig
         If Controller <> "Custom" Then
             DisableCombos()
         End If
-    End Function
+    End Sub
 
 End Class
