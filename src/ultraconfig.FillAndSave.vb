@@ -422,7 +422,7 @@ Partial Public Class ultraconfig
                     ' Only these two trees get the clone-name and dir-name children. SaveFav reads
                     ' Nodes(2) and Nodes(3) of TreeView1, which exist only when the tree was
                     ' filled here.
-                    If TV.Name.ToString = "TreeView1" Or TV.Name.ToString = "tvMainList" Then
+                    If TV.Name = "TreeView1" Or TV.Name = "tvMainList" Then
                         myTreeViewItem.Nodes.Add(fname)
                         myTreeViewItem.Nodes.Add(direname)
                     End If
@@ -433,7 +433,7 @@ Partial Public Class ultraconfig
             sr1.Close()
             fs1.Close()
             ' Only the main list updates the total label and calls Count.
-            If TV.Name.ToString = "tvMainList" Then
+            If TV.Name = "tvMainList" Then
                 lblTotal.Text = tgnum.ToString & " Games Total"
                 Count()
             End If
